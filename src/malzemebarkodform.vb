@@ -18,6 +18,373 @@ Partial Public Class malzemebarkodform
     'Bileşen tasarımcısı için gereklidir.
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.GridControl1 = New GridControl()
+        Me.GridView1 = New GridView()
+        Me.GridColumn1 = New GridColumn()
+        Me.RepositoryItemImageComboBox1 = New RepositoryItemImageComboBox()
+        Me.GridColumn24 = New GridColumn()
+        Me.GridColumn2 = New GridColumn()
+        Me.GridColumn3 = New GridColumn()
+        Me.GridColumn9 = New GridColumn()
+        Me.GridColumn25 = New GridColumn()
+        Me.GridColumn31 = New GridColumn()
+        Me.GridColumn30 = New GridColumn()
+        Me.GridColumn29 = New GridColumn()
+        Me.GridColumn28 = New GridColumn()
+        Me.GridColumn27 = New GridColumn()
+        Me.GridColumn5 = New GridColumn()
+        Me.RepositoryItemImageComboBox2 = New RepositoryItemImageComboBox()
+        Me.GridColumn6 = New GridColumn()
+        Me.GridColumn8 = New GridColumn()
+        Me.RepositoryItemImageComboBox3 = New RepositoryItemImageComboBox()
+        Me.GridColumn11 = New GridColumn()
+        Me.GridColumn26 = New GridColumn()
+        Me.RepositoryItemTextEdit3 = New RepositoryItemTextEdit()
+        Me.stokref = New GridColumn()
+        Me.GridColumn7 = New GridColumn()
+        Me.GridColumn4 = New GridColumn()
+        Me.RepositoryItemTextEdit1 = New RepositoryItemTextEdit()
+        Me.GroupBox1 = New GroupBox()
+        Me.SimpleButton2 = New SimpleButton()
+        Me.SimpleButton1 = New SimpleButton()
+        Me.Label6 = New Label()
+        Me.ozkod = New ComboBoxEdit()
+        Me.Label5 = New Label()
+        Me.ozkod5 = New ComboBoxEdit()
+        Me.Label4 = New Label()
+        Me.ozkod4 = New ComboBoxEdit()
+        Me.Label3 = New Label()
+        Me.ozkod3 = New ComboBoxEdit()
+        Me.Label2 = New Label()
+        Me.ozkod2 = New ComboBoxEdit()
+        Me.Label1 = New Label()
+        Me.gruplist = New ComboBoxEdit()
+        Me.yazadetex = New TextEdit()
+        Me.Label7 = New Label()
+        Me.SimpleButton5 = New SimpleButton()
+        Me.GridColumn12 = New GridColumn()
+        Me.SimpleButton6 = New SimpleButton()
+        Me.BarManager1 = New BarManager(Me.components)
+        Me.barDockControlTop = New BarDockControl()
+        Me.barDockControlBottom = New BarDockControl()
+        Me.barDockControlLeft = New BarDockControl()
+        Me.barDockControlRight = New BarDockControl()
+        Me.SimpleButton3 = New DropDownButton()
+        Me.popupControlContainer2 = New PopupControlContainer()
+        Me.SimpleButton7 = New SimpleButton()
+        Me.Label8 = New Label()
+        Me.barno = New TextEdit()
+        Me.Label9 = New Label()
+        Me.bartip = New ComboBoxEdit()
+        Me.GridColumn13 = New GridColumn()
+        Me.RepositoryItemImageComboBox4 = New RepositoryItemImageComboBox()
+        Me.SplitContainerControl1 = New SplitContainerControl()
+        Me.GridControl2 = New GridControl()
+        Me.GridView2 = New GridView()
+        Me.GridColumn16 = New GridColumn()
+        Me.RepositoryItemImageComboBox5 = New RepositoryItemImageComboBox()
+        Me.GridColumn17 = New GridColumn()
+        Me.GridColumn18 = New GridColumn()
+        Me.GridColumn19 = New GridColumn()
+        Me.GridColumn20 = New GridColumn()
+        Me.GridColumn21 = New GridColumn()
+        Me.GridColumn22 = New GridColumn()
+        Me.GridColumn23 = New GridColumn()
+        Me.GridColumn32 = New GridColumn()
+        Me.GridColumn33 = New GridColumn()
+        Me.GridColumn34 = New GridColumn()
+        Me.GridColumn35 = New GridColumn()
+        Me.RepositoryItemImageComboBox6 = New RepositoryItemImageComboBox()
+        Me.GridColumn36 = New GridColumn()
+        Me.GridColumn37 = New GridColumn()
+        Me.GridColumn38 = New GridColumn()
+        Me.RepositoryItemImageComboBox7 = New RepositoryItemImageComboBox()
+        Me.GridColumn39 = New GridColumn()
+        Me.RepositoryItemImageComboBox8 = New RepositoryItemImageComboBox()
+        Me.GridColumn42 = New GridColumn()
+        Me.RepositoryItemTextEdit2 = New RepositoryItemTextEdit()
+        Me.GridColumn43 = New GridColumn()
+        Me.GridColumn44 = New GridColumn()
+        Me.GridColumn45 = New GridColumn()
+        Me.GridColumn46 = New GridColumn()
+        Me.GridColumn47 = New GridColumn()
+        Me.RepositoryItemTextEdit4 = New RepositoryItemTextEdit()
+        Me.SimpleButton9 = New SimpleButton()
+        Me.SimpleButton11 = New SimpleButton()
+        Me.SimpleButton10 = New SimpleButton()
+        Me.LabelControl17 = New LabelControl()
+        Me.barkodtext = New TextEdit()
+        Me.GridColumn49 = New GridColumn()
+        Me.GridColumn50 = New GridColumn()
+        Me.RepositoryItemTextEdit5 = New RepositoryItemTextEdit()
+        Me.RepositoryItemTextEdit6 = New RepositoryItemTextEdit()
+        Me.SimpleButton13 = New SimpleButton()
+        Me.RepositoryItemImageComboBox9 = New RepositoryItemImageComboBox()
+        Me.ımageCollection1 = New ImageCollection(Me.components)
+        Me.RepositoryItemCheckEdit1 = New RepositoryItemCheckEdit()
+        Me.RepositoryItemImageEdit1 = New RepositoryItemImageEdit()
+        Me.yukletimer = New Timer(Me.components)
+        Me.SimpleButton14 = New SimpleButton()
+        Me.GridColumn57 = New GridColumn()
+        Me.RepositoryItemImageComboBox10 = New RepositoryItemImageComboBox()
+        Me.ımageCollection2 = New ImageCollection(Me.components)
+        Me.GridColumn58 = New GridColumn()
+        Me.RepositoryItemImageComboBox11 = New RepositoryItemImageComboBox()
+        Me.Bar1 = New Bar()
+        Me.BarStaticItem11 = New BarStaticItem()
+        Me.BarStaticItem5 = New BarStaticItem()
+        Me.BarStaticItem6 = New BarStaticItem()
+        Me.BarStaticItem7 = New BarStaticItem()
+        Me.BarStaticItem8 = New BarStaticItem()
+        Me.BarStaticItem9 = New BarStaticItem()
+        Me.BarStaticItem1 = New BarStaticItem()
+        Me.BarButtonItem30 = New BarButtonItem()
+        Me.BarStaticItem2 = New BarStaticItem()
+        Me.BarStaticItem3 = New BarStaticItem()
+        Me.BarStaticItem4 = New BarStaticItem()
+        Me.BarStaticItem10 = New BarStaticItem()
+        Me.BarButtonItem1 = New BarButtonItem()
+        Me.PopupMenu1 = New PopupMenu(Me.components)
+        Me.BarSubItem1 = New BarSubItem()
+        Me.BarButtonItem2 = New BarButtonItem()
+        Me.BarButtonItem3 = New BarButtonItem()
+        Me.Bar2 = New Bar()
+        Me.BarSubItem2 = New BarSubItem()
+        Me.BarButtonItem4 = New BarButtonItem()
+        Me.BarButtonItem5 = New BarButtonItem()
+        Me.BarEditItem1 = New BarEditItem()
+        Me.RepositoryItemProgressBar1 = New RepositoryItemProgressBar()
+        Me.GridColumn10 = New GridColumn()
+        Me.GridColumn14 = New GridColumn()
+        Me.RepositoryItemDateEdit1 = New RepositoryItemDateEdit()
+        Me.RepositoryItemDateEdit2 = New RepositoryItemDateEdit()
+        Me.yerlicombo = New ImageComboBoxEdit()
+        Me.Label10 = New Label()
+        Me.GridColumn15 = New GridColumn()
+        Me.GridColumn40 = New GridColumn()
+        Me.aramatex = New TextEdit()
+        Me.LabelControl1 = New LabelControl()
+        Me.GridColumn41 = New GridColumn()
+        Me.GridColumn48 = New GridColumn()
+        Me.GridColumn51 = New GridColumn()
+        Me.GridColumn52 = New GridColumn()
+        Me.RepositoryItemTextEdit7 = New RepositoryItemTextEdit()
+        Me.RepositoryItemTextEdit8 = New RepositoryItemTextEdit()
+        Me.GridColumn53 = New GridColumn()
+        Me.RepositoryItemImageComboBox12 = New RepositoryItemImageComboBox()
+        Me.GridColumn54 = New GridColumn()
+        Me.GridColumn55 = New GridColumn()
+        Me.SimpleButton8 = New SimpleButton()
+        Me.SimpleButton12 = New SimpleButton()
+        Me.GridColumn56 = New GridColumn()
+        Me.Label12 = New Label()
+        Me.Label11 = New Label()
+        Me.Label16 = New Label()
+        Me.Label15 = New Label()
+        Me.Label14 = New Label()
+        Me.Label13 = New Label()
+        Me.grupkodtex = New ComboBoxEdit()
+        Me.ozkodtex5 = New ComboBoxEdit()
+        Me.ozkodtex4 = New ComboBoxEdit()
+        Me.ozkodtex3 = New ComboBoxEdit()
+        Me.ozkodtex2 = New ComboBoxEdit()
+        Me.ozkodtex = New ComboBoxEdit()
+        Me.GridColumn59 = New GridColumn()
+        Me.GridColumn60 = New GridColumn()
+        Me.GridColumn61 = New GridColumn()
+        Me.GridColumn62 = New GridColumn()
+        Me.GridColumn64 = New GridColumn()
+        Me.GridColumn63 = New GridColumn()
+        Me.GridColumn65 = New GridColumn()
+        Me.GridColumn66 = New GridColumn()
+        Me.GridColumn67 = New GridColumn()
+        Me.GridColumn68 = New GridColumn()
+        Me.GridColumn69 = New GridColumn()
+        Me.SimpleButton15 = New SimpleButton()
+        Me.barolancek = New CheckEdit()
+        Me.PopupMenu2 = New PopupMenu(Me.components)
+        Me.BarButtonItem6 = New BarButtonItem()
+        Me.BarButtonItem7 = New BarButtonItem()
+        Me.DropDownButton1 = New DropDownButton()
+        Me.GridColumn70 = New GridColumn()
+        Me.SuspendLayout()
+        Me.GridControl1.Dock = DockStyle.Fill
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.RepositoryItems.AddRange(New RepositoryItem() {Me.RepositoryItemImageComboBox1, Me.RepositoryItemImageComboBox2, Me.RepositoryItemImageComboBox3, Me.RepositoryItemTextEdit3, Me.RepositoryItemTextEdit1, Me.RepositoryItemImageComboBox4})
+        Me.GridView1.Columns.AddRange(New GridColumn() {Me.GridColumn1, Me.GridColumn24, Me.GridColumn2, Me.GridColumn3, Me.GridColumn9, Me.GridColumn25, Me.GridColumn31, Me.GridColumn30, Me.GridColumn29, Me.GridColumn28, Me.GridColumn27, Me.GridColumn5, Me.GridColumn6, Me.GridColumn8, Me.GridColumn11, Me.GridColumn26, Me.stokref, Me.GridColumn7, Me.GridColumn4, Me.GridColumn12, Me.GridColumn13})
+        Me.GroupBox1.Controls.AddRange(New Control() {Me.SimpleButton2, Me.SimpleButton1, Me.Label6, Me.ozkod, Me.Label5, Me.ozkod5, Me.Label4, Me.ozkod4, Me.Label3, Me.ozkod3, Me.Label2, Me.ozkod2, Me.Label1, Me.gruplist, Me.yazadetex, Me.Label7, Me.SimpleButton5, Me.SimpleButton6, Me.SimpleButton3, Me.SimpleButton9, Me.SimpleButton11, Me.SimpleButton10, Me.LabelControl17, Me.barkodtext, Me.SimpleButton13, Me.SimpleButton14, Me.yerlicombo, Me.Label10, Me.aramatex, Me.LabelControl1, Me.SimpleButton8, Me.SimpleButton12, Me.Label12, Me.Label11, Me.Label16, Me.Label15, Me.Label14, Me.Label13, Me.grupkodtex, Me.ozkodtex5, Me.ozkodtex4, Me.ozkodtex3, Me.ozkodtex2, Me.ozkodtex, Me.SimpleButton15, Me.barolancek, Me.DropDownButton1})
+        Me.GroupBox1.Dock = DockStyle.Top
+        Me.GroupBox1.Size = New Size(1060, 185)
+        Me.GroupBox1.Text = "GroupBox1"
+        Me.SimpleButton2.Location = New Point(8, 124)
+        Me.SimpleButton2.Size = New Size(120, 23)
+        Me.SimpleButton2.Text = "SimpleButton2"
+        Me.SimpleButton1.Location = New Point(138, 124)
+        Me.SimpleButton1.Size = New Size(120, 23)
+        Me.SimpleButton1.Text = "SimpleButton1"
+        Me.Label6.Location = New Point(8, 16)
+        Me.Label6.Text = "Label6"
+        Me.ozkod.Location = New Point(8, 40)
+        Me.Label5.Location = New Point(138, 16)
+        Me.Label5.Text = "Label5"
+        Me.ozkod5.Location = New Point(138, 40)
+        Me.Label4.Location = New Point(268, 16)
+        Me.Label4.Text = "Label4"
+        Me.ozkod4.Location = New Point(268, 40)
+        Me.Label3.Location = New Point(398, 16)
+        Me.Label3.Text = "Label3"
+        Me.ozkod3.Location = New Point(398, 40)
+        Me.Label2.Location = New Point(528, 16)
+        Me.Label2.Text = "Label2"
+        Me.ozkod2.Location = New Point(528, 40)
+        Me.Label1.Location = New Point(658, 16)
+        Me.Label1.Text = "Label1"
+        Me.gruplist.Location = New Point(658, 40)
+        Me.yazadetex.Location = New Point(788, 40)
+        Me.Label7.Location = New Point(788, 16)
+        Me.Label7.Text = "Label7"
+        Me.SimpleButton5.Location = New Point(268, 124)
+        Me.SimpleButton5.Size = New Size(120, 23)
+        Me.SimpleButton5.Text = "SimpleButton5"
+        Me.SimpleButton6.Location = New Point(398, 124)
+        Me.SimpleButton6.Size = New Size(120, 23)
+        Me.SimpleButton6.Text = "SimpleButton6"
+        Me.BarManager1.Bars.AddRange(New Bar() {Me.Bar1, Me.Bar2})
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.SetPopupContextMenu(Me.GridControl1, Me.PopupMenu1)
+        Me.BarManager1.StatusBar = Me.Bar1
+        Me.barDockControlTop.Dock = DockStyle.Top
+        Me.barDockControlBottom.Dock = DockStyle.Bottom
+        Me.barDockControlLeft.Dock = DockStyle.Left
+        Me.barDockControlRight.Dock = DockStyle.Right
+        Me.SimpleButton3.DropDownControl = Me.popupControlContainer2
+        Me.SimpleButton3.Location = New Point(528, 124)
+        Me.SimpleButton3.Size = New Size(120, 23)
+        Me.SimpleButton3.Text = "SimpleButton3"
+        Me.popupControlContainer2.Controls.AddRange(New Control() {Me.SimpleButton7, Me.Label8, Me.barno, Me.Label9, Me.bartip})
+        Me.popupControlContainer2.Size = New Size(240, 92)
+        Me.SimpleButton7.Location = New Point(110, 64)
+        Me.SimpleButton7.Size = New Size(120, 23)
+        Me.SimpleButton7.Text = "SimpleButton7"
+        Me.Label8.Location = New Point(8, 8)
+        Me.Label8.Text = "Label8"
+        Me.barno.Location = New Point(110, 8)
+        Me.Label9.Location = New Point(8, 36)
+        Me.Label9.Text = "Label9"
+        Me.bartip.Location = New Point(110, 36)
+        Me.SplitContainerControl1.Dock = DockStyle.Fill
+        Me.SplitContainerControl1.Panel1.Controls.Add(Me.GridControl1)
+        Me.SplitContainerControl1.Panel2.Controls.Add(Me.GridControl2)
+        Me.GridControl2.Dock = DockStyle.Fill
+        Me.GridControl2.MainView = Me.GridView2
+        Me.GridControl2.RepositoryItems.AddRange(New RepositoryItem() {Me.RepositoryItemImageComboBox5, Me.RepositoryItemImageComboBox6, Me.RepositoryItemImageComboBox7, Me.RepositoryItemImageComboBox8, Me.RepositoryItemTextEdit2, Me.RepositoryItemTextEdit4, Me.RepositoryItemTextEdit5, Me.RepositoryItemTextEdit6, Me.RepositoryItemImageComboBox9, Me.RepositoryItemCheckEdit1, Me.RepositoryItemImageEdit1, Me.RepositoryItemImageComboBox10, Me.RepositoryItemImageComboBox11, Me.RepositoryItemDateEdit1, Me.RepositoryItemDateEdit2, Me.RepositoryItemTextEdit7, Me.RepositoryItemTextEdit8, Me.RepositoryItemImageComboBox12})
+        Me.GridView2.Columns.AddRange(New GridColumn() {Me.GridColumn16, Me.GridColumn17, Me.GridColumn18, Me.GridColumn19, Me.GridColumn20, Me.GridColumn21, Me.GridColumn22, Me.GridColumn23, Me.GridColumn32, Me.GridColumn33, Me.GridColumn34, Me.GridColumn35, Me.GridColumn36, Me.GridColumn37, Me.GridColumn38, Me.GridColumn39, Me.GridColumn42, Me.GridColumn43, Me.GridColumn44, Me.GridColumn45, Me.GridColumn46, Me.GridColumn47, Me.GridColumn49, Me.GridColumn50, Me.GridColumn57, Me.GridColumn58, Me.GridColumn10, Me.GridColumn14, Me.GridColumn15, Me.GridColumn40, Me.GridColumn41, Me.GridColumn48, Me.GridColumn51, Me.GridColumn52, Me.GridColumn53, Me.GridColumn54, Me.GridColumn55, Me.GridColumn56, Me.GridColumn59, Me.GridColumn60, Me.GridColumn61, Me.GridColumn62, Me.GridColumn64, Me.GridColumn63, Me.GridColumn65, Me.GridColumn66, Me.GridColumn67, Me.GridColumn68, Me.GridColumn69, Me.GridColumn70})
+        Me.SimpleButton9.Location = New Point(658, 124)
+        Me.SimpleButton9.Size = New Size(120, 23)
+        Me.SimpleButton9.Text = "SimpleButton9"
+        Me.SimpleButton11.Location = New Point(788, 124)
+        Me.SimpleButton11.Size = New Size(120, 23)
+        Me.SimpleButton11.Text = "SimpleButton11"
+        Me.SimpleButton10.Location = New Point(918, 124)
+        Me.SimpleButton10.Size = New Size(120, 23)
+        Me.SimpleButton10.Text = "SimpleButton10"
+        Me.LabelControl17.Location = New Point(788, 68)
+        Me.LabelControl17.Text = "LabelControl17"
+        Me.barkodtext.Location = New Point(788, 92)
+        Me.SimpleButton13.Location = New Point(8, 152)
+        Me.SimpleButton13.Size = New Size(120, 23)
+        Me.SimpleButton13.Text = "SimpleButton13"
+        Me.SimpleButton14.Location = New Point(138, 152)
+        Me.SimpleButton14.Size = New Size(120, 23)
+        Me.SimpleButton14.Text = "SimpleButton14"
+        Me.Bar1.AddItems(New BarItem() {Me.BarStaticItem11, Me.BarStaticItem5, Me.BarStaticItem6, Me.BarStaticItem7, Me.BarStaticItem8, Me.BarStaticItem9, Me.BarStaticItem1, Me.BarButtonItem30, Me.BarStaticItem2, Me.BarStaticItem3, Me.BarStaticItem4, Me.BarStaticItem10, Me.BarButtonItem1})
+        Me.BarStaticItem11.Caption = "BarStaticItem11"
+        Me.BarStaticItem5.Caption = "BarStaticItem5"
+        Me.BarStaticItem6.Caption = "BarStaticItem6"
+        Me.BarStaticItem7.Caption = "BarStaticItem7"
+        Me.BarStaticItem8.Caption = "BarStaticItem8"
+        Me.BarStaticItem9.Caption = "BarStaticItem9"
+        Me.BarStaticItem1.Caption = "BarStaticItem1"
+        Me.BarButtonItem30.Caption = "BarButtonItem30"
+        Me.BarStaticItem2.Caption = "BarStaticItem2"
+        Me.BarStaticItem3.Caption = "BarStaticItem3"
+        Me.BarStaticItem4.Caption = "BarStaticItem4"
+        Me.BarStaticItem10.Caption = "BarStaticItem10"
+        Me.BarButtonItem1.Caption = "BarButtonItem1"
+        Me.PopupMenu1.AddItems(New BarItem() {Me.BarSubItem1})
+        Me.BarSubItem1.Caption = "BarSubItem1"
+        Me.BarSubItem1.AddItems(New BarItem() {Me.BarButtonItem2, Me.BarButtonItem3})
+        Me.BarButtonItem2.Caption = "BarButtonItem2"
+        Me.BarButtonItem3.Caption = "BarButtonItem3"
+        Me.Bar2.AddItems(New BarItem() {Me.BarSubItem2, Me.BarEditItem1})
+        Me.Bar2.DockStyle = BarDockStyle.Top
+        Me.BarSubItem2.Caption = "BarSubItem2"
+        Me.BarSubItem2.AddItems(New BarItem() {Me.BarButtonItem4, Me.BarButtonItem5})
+        Me.BarButtonItem4.Caption = "BarButtonItem4"
+        Me.BarButtonItem5.Caption = "BarButtonItem5"
+        Me.BarEditItem1.Caption = "BarEditItem1"
+        Me.BarEditItem1.Edit = Me.RepositoryItemProgressBar1
+        Me.yerlicombo.Location = New Point(918, 40)
+        Me.Label10.Location = New Point(918, 16)
+        Me.Label10.Text = "Label10"
+        Me.aramatex.Location = New Point(918, 92)
+        Me.LabelControl1.Location = New Point(918, 68)
+        Me.LabelControl1.Text = "LabelControl1"
+        Me.SimpleButton8.Location = New Point(268, 152)
+        Me.SimpleButton8.Size = New Size(120, 23)
+        Me.SimpleButton8.Text = "SimpleButton8"
+        Me.SimpleButton12.Location = New Point(398, 152)
+        Me.SimpleButton12.Size = New Size(120, 23)
+        Me.SimpleButton12.Text = "SimpleButton12"
+        Me.Label12.Location = New Point(8, 68)
+        Me.Label12.Text = "Label12"
+        Me.Label11.Location = New Point(138, 68)
+        Me.Label11.Text = "Label11"
+        Me.Label16.Location = New Point(268, 68)
+        Me.Label16.Text = "Label16"
+        Me.Label15.Location = New Point(398, 68)
+        Me.Label15.Text = "Label15"
+        Me.Label14.Location = New Point(528, 68)
+        Me.Label14.Text = "Label14"
+        Me.Label13.Location = New Point(658, 68)
+        Me.Label13.Text = "Label13"
+        Me.grupkodtex.Location = New Point(8, 92)
+        Me.ozkodtex5.Location = New Point(138, 92)
+        Me.ozkodtex4.Location = New Point(268, 92)
+        Me.ozkodtex3.Location = New Point(398, 92)
+        Me.ozkodtex2.Location = New Point(528, 92)
+        Me.ozkodtex.Location = New Point(658, 92)
+        Me.SimpleButton15.Location = New Point(528, 152)
+        Me.SimpleButton15.Size = New Size(120, 23)
+        Me.SimpleButton15.Text = "SimpleButton15"
+        Me.barolancek.Location = New Point(788, 152)
+        Me.barolancek.Text = "barolancek"
+        Me.PopupMenu2.AddItems(New BarItem() {Me.BarButtonItem6, Me.BarButtonItem7})
+        Me.BarButtonItem6.Caption = "BarButtonItem6"
+        Me.BarButtonItem7.Caption = "BarButtonItem7"
+        Me.DropDownButton1.DropDownControl = Me.PopupMenu2
+        Me.DropDownButton1.Location = New Point(658, 152)
+        Me.DropDownButton1.Size = New Size(120, 23)
+        Me.DropDownButton1.Text = "DropDownButton1"
+        Me.ClientSize = New Size(1060, 700)
+        Me.Controls.Add(Me.SplitContainerControl1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Text = "malzemebarkodform"
+        Me.ResumeLayout(False)
+    End Sub
+
+
     ''' <summary>
     ''' The form designer owns these fields and rewrites this block when the form is edited. A
     ''' Handles clause binds to a field by name, so renaming or removing one here breaks that

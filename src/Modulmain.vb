@@ -1,0 +1,5 @@
+Module Modulmain
+    Sub Main()
+        Application.Run(New malzemebarkodform())
+    End Sub
+End Module
