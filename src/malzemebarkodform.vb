@@ -1,8 +1,6 @@
 Partial Public Class malzemebarkodform
     Inherits DevExpress.XtraEditors.XtraForm
 
-    'Required by the Windows Form Designer
-
     Dim data1 As New DataTable
     Dim data2 As New DataTable
     ''' <summary>
